@@ -49,6 +49,7 @@ Public Class Form1
         road.Enqueue(str)
         ansStep.Enqueue(str)
         go()
+        If move Is Nothing Then Exit Sub
         TextBox20.Text = move.Count - 1
         Dim i As Integer = 9
 
@@ -68,8 +69,15 @@ Public Class Form1
 
             ' road and ansStep are parallel, so each layout pairs with the path dequeued beside it
             ' and both must always be enqueued together. Layouts already in kill are skipped. If
-            ' road empties with no goal found, Dequeue throws InvalidOperationException.
+            ' road empties with no goal found, as from a board with no blank, any playback stops,
+            ' Steps says so and move is left Nothing.
             Do
+                If road.Count = 0 Then
+                    Timer1.Enabled = False
+                    TextBox20.Text = "無解"
+                    move = Nothing
+                    Exit Sub
+                End If
                 nowcheck = road.Dequeue()
                 tempStep = ansStep.Dequeue()
                 If Array.IndexOf(kill, nowcheck) = -1 Then
@@ -216,6 +224,7 @@ Public Class Form1
         road.Enqueue(str)
         ansStep.Enqueue(str)
         go()
+        If move Is Nothing Then Exit Sub
         Timer1.Enabled = True
     End Sub
 

@@ -71,11 +71,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BoardWithoutBlankEmptiesTheQueue()
+    Public Sub BoardWithoutBlankShowsNoSolutionAndStopsPlayback()
         Using form As New Form1()
             form.Show()
+            SetBoard(form, "12_843765")
+            Press(form, 3)
             SetBoard(form, "123697854")
-            Assert.Throws(Of InvalidOperationException)(Sub() Press(form, 2))
+            Press(form, 2)
+            Press(form, 3)
+            Dim deadline As Date = Now.AddSeconds(1.5)
+            Do While Now < deadline
+                Application.DoEvents()
+            Loop
+            Assert.Equal("無解", form.Controls("TextBox20").Text)
         End Using
     End Sub
 End Class
