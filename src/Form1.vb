@@ -32,7 +32,7 @@ Public Class Form1
     Sub reset()
         road = New Queue()
         ansStep = New Queue()
-        ReDim kill(0)   '空間大小設定為0，清除所有資料
+        kill.Clear()   '清除所有資料
         ' Starting at -1 makes the first timer tick show move(0), the start layout.
         count = -1
     End Sub
@@ -80,9 +80,8 @@ Public Class Form1
                 End If
                 nowcheck = road.Dequeue()
                 tempStep = ansStep.Dequeue()
-                If Array.IndexOf(kill, nowcheck) = -1 Then
-                    ReDim Preserve kill(UBound(kill) + 1)
-                    kill(UBound(kill)) = nowcheck
+                If Not kill.Contains(nowcheck) Then
+                    kill.Add(nowcheck)
                     Exit Do
                 End If
             Loop
@@ -228,7 +227,7 @@ Public Class Form1
         Timer1.Enabled = True
     End Sub
 
-    Dim kill() As String = New String(0) {}
+    Dim kill As HashSet(Of String) = New HashSet(Of String)()
     Dim count As Integer
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Stops after the goal is shown; otherwise one more move each tick.

@@ -50,6 +50,12 @@ Public Class Form1Tests
             Press(form, 2)
             Assert.Equal("123804765", Board(form, 10))
             Assert.Equal("8", form.Controls("TextBox20").Text)
+            ' A Random Set board 18 moves away must not freeze the window.
+            SetBoard(form, "1234_5678")
+            Dim watch As Stopwatch = Stopwatch.StartNew()
+            Press(form, 2)
+            Assert.InRange(watch.ElapsedMilliseconds, 0, 8000)
+            Assert.Equal("18", form.Controls("TextBox20").Text)
         End Using
     End Sub
 
