@@ -8,7 +8,7 @@ Public Class Form1
     Dim road As Queue = New Queue() '將新的資料推入佇列尾端
     Dim ansStep As Queue = New Queue() '路徑
     Dim temp(,) As Integer
-    Dim move() As String '存放解答步驟
+    Dim path() As String '存放解答步驟
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         End
@@ -33,7 +33,7 @@ Public Class Form1
         road = New Queue()
         ansStep = New Queue()
         kill.Clear()   '清除所有資料
-        ' Starting at -1 makes the first timer tick show move(0), the start layout.
+        ' Starting at -1 makes the first timer tick show path(0), the start layout.
         count = -1
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click  '極速運行
@@ -49,8 +49,8 @@ Public Class Form1
         road.Enqueue(str)
         ansStep.Enqueue(str)
         go()
-        If move Is Nothing Then Exit Sub
-        TextBox20.Text = move.Count - 1
+        If path Is Nothing Then Exit Sub
+        TextBox20.Text = path.Count - 1
         Dim i As Integer = 9
 
 
@@ -58,7 +58,7 @@ Public Class Form1
             For x As Integer = 1 To 3
                 i = i + 1
                 ' i-9 picks character 1..9 of the final layout for TextBox10..18.
-                Me.Controls("TextBox" & i).Text = Mid(move(UBound(move)), i - 9, 1)
+                Me.Controls("TextBox" & i).Text = Mid(path(UBound(path)), i - 9, 1)
             Next
         Next
     End Sub
@@ -70,12 +70,12 @@ Public Class Form1
             ' road and ansStep are parallel, so each layout pairs with the path dequeued beside it
             ' and both must always be enqueued together. Layouts already in kill are skipped. If
             ' road empties with no goal found, as from a board with no blank, any playback stops,
-            ' Steps says so and move is left Nothing.
+            ' Steps says so and path is left Nothing.
             Do
                 If road.Count = 0 Then
                     Timer1.Enabled = False
                     TextBox20.Text = "無解"
-                    move = Nothing
+                    path = Nothing
                     Exit Sub
                 End If
                 nowcheck = road.Dequeue()
@@ -86,9 +86,9 @@ Public Class Form1
                 End If
             Loop
             If Array.IndexOf(ans, nowcheck) <> -1 Then
-                ' The path reads "start s1 ... goal", so move(0) is the start and UBound(move) is
+                ' The path reads "start s1 ... goal", so path(0) is the start and UBound(path) is
                 ' the move count.
-                move = Split(tempStep, " ")
+                path = Split(tempStep, " ")
                 Exit Do
             End If
 
@@ -223,7 +223,7 @@ Public Class Form1
         road.Enqueue(str)
         ansStep.Enqueue(str)
         go()
-        If move Is Nothing Then Exit Sub
+        If path Is Nothing Then Exit Sub
         Timer1.Enabled = True
     End Sub
 
@@ -231,7 +231,7 @@ Public Class Form1
     Dim count As Integer
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Stops after the goal is shown; otherwise one more move each tick.
-        If count = UBound(move) Then
+        If count = UBound(path) Then
             Timer1.Enabled = False
         Else
             count += 1
@@ -240,7 +240,7 @@ Public Class Form1
             For y As Integer = 1 To 3
                 For x As Integer = 1 To 3
                     i = i + 1
-                    Me.Controls("TextBox" & i).Text = Mid(move(count), i - 9, 1)
+                    Me.Controls("TextBox" & i).Text = Mid(path(count), i - 9, 1)
                 Next
             Next
         End If
