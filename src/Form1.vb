@@ -32,7 +32,7 @@ Public Class Form1
     Sub reset()
         road = New Queue()
         ansStep = New Queue()
-        kill.Clear()   '清除所有資料
+        visited.Clear()   '清除所有資料
         ' Starting at -1 makes the first timer tick show path(0), the start layout.
         count = -1
     End Sub
@@ -68,7 +68,7 @@ Public Class Form1
             Dim tempStep As String
 
             ' road and ansStep are parallel, so each layout pairs with the path dequeued beside it
-            ' and both must always be enqueued together. Layouts already in kill are skipped. If
+            ' and both must always be enqueued together. Layouts already in visited are skipped. If
             ' road empties with no goal found, as from a board with no blank, any playback stops,
             ' Steps says so and path is left Nothing.
             Do
@@ -80,8 +80,8 @@ Public Class Form1
                 End If
                 nowcheck = road.Dequeue()
                 tempStep = ansStep.Dequeue()
-                If Not kill.Contains(nowcheck) Then
-                    kill.Add(nowcheck)
+                If Not visited.Contains(nowcheck) Then
+                    visited.Add(nowcheck)
                     Exit Do
                 End If
             Loop
@@ -227,7 +227,7 @@ Public Class Form1
         Timer1.Enabled = True
     End Sub
 
-    Dim kill As HashSet(Of String) = New HashSet(Of String)()
+    Dim visited As HashSet(Of String) = New HashSet(Of String)()
     Dim count As Integer
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Stops after the goal is shown; otherwise one more move each tick.
