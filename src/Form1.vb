@@ -94,13 +94,12 @@ Public Class Form1
 
             inputMap(nowcheck)
             ' act changes temp in place, so each neighbour move starts from a fresh copy of map.
-            ' map must stay on the current layout, because act calls search() on map to find the
-            ' blank.
+            ' map must stay on the current layout, because act calls findBlank() on map.
             temp = map.Clone()
-            ' search() gives the blank's row-major position 1..9. Each case lists the column,row
+            ' findBlank() gives the blank's row-major position 1..9. Each case lists the column,row
             ' of every tile next to it; for example, a blank at 1 moves the tiles at (2,1) and
             ' (1,2). A board with no 0 gives 0, matches no case and adds no moves.
-            Select Case search()
+            Select Case findBlank()
                 Case 1
                     act(2, 1, tempStep)
                     temp = map.Clone()
@@ -167,7 +166,7 @@ Public Class Form1
         For r As Integer = 1 To 3
             For c As Integer = 1 To 3
                 i = i + 1
-                If i = search() Then
+                If i = findBlank() Then
                     ' Slides tile (x,y) into the blank at (c,r) and leaves the blank at (x,y).
                     temp(c, r) = temp(x, y)
                     temp(x, y) = 0
@@ -187,19 +186,17 @@ Public Class Form1
         Next
         Return st
     End Function
-    Function search() As Integer
+    Function findBlank() As Integer
         Dim i As Integer = 0
-        Dim tempNum As Integer
         For r As Integer = 1 To 3
             For c As Integer = 1 To 3
                 i = i + 1
                 If map(c, r) = 0 Then
-                    tempNum = i
-                    Return tempNum
+                    Return i
                 End If
             Next
         Next
-        Return tempNum
+        Return 0
     End Function
     Sub inputMap(ByVal st As String)
         Dim i As Integer = 0
