@@ -104,26 +104,22 @@ Public Class Form1
                     act(2, 1, tempStep)
                     temp = map.Clone()
                     act(1, 2, tempStep)
-                    Exit Select
                 Case 2
                     act(1, 1, tempStep)
                     temp = map.Clone()
                     act(3, 1, tempStep)
                     temp = map.Clone()
                     act(2, 2, tempStep)
-                    Exit Select
                 Case 3
                     act(2, 1, tempStep)
                     temp = map.Clone()
                     act(3, 2, tempStep)
-                    Exit Select
                 Case 4
                     act(1, 1, tempStep)
                     temp = map.Clone()
                     act(2, 2, tempStep)
                     temp = map.Clone()
                     act(1, 3, tempStep)
-                    Exit Select
                 Case 5
                     act(2, 1, tempStep)
                     temp = map.Clone()
@@ -132,31 +128,26 @@ Public Class Form1
                     act(3, 2, tempStep)
                     temp = map.Clone()
                     act(2, 3, tempStep)
-                    Exit Select
                 Case 6
                     act(3, 1, tempStep)
                     temp = map.Clone()
                     act(2, 2, tempStep)
                     temp = map.Clone()
                     act(3, 3, tempStep)
-                    Exit Select
                 Case 7
                     act(1, 2, tempStep)
                     temp = map.Clone()
                     act(2, 3, tempStep)
-                    Exit Select
                 Case 8
                     act(2, 2, tempStep)
                     temp = map.Clone()
                     act(1, 3, tempStep)
                     temp = map.Clone()
                     act(3, 3, tempStep)
-                    Exit Select
                 Case 9
                     act(3, 2, tempStep)
                     temp = map.Clone()
                     act(2, 3, tempStep)
-                    Exit Select
             End Select
         Loop
     End Sub
