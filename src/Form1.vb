@@ -172,7 +172,7 @@ Public Class Form1
         Dim st As String = ""
         For r As Integer = 1 To 3
             For c As Integer = 1 To 3
-                st = st & Val(tempMap(c, r))
+                st = st & tempMap(c, r)
             Next
         Next
         Return st
