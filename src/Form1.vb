@@ -68,7 +68,7 @@ Public Class Form1
             Dim tempStep As String
 
             ' road and ansStep are parallel, so each layout pairs with the path dequeued beside it
-            ' and both must always be enqueued together. Layouts already in visited are skipped. If
+            ' and both must always be enqueued together. Layouts already visited are skipped. If
             ' road empties with no goal found, as from a board with no blank, any playback stops,
             ' Steps says so and path is left Nothing.
             Do
